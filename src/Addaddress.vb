@@ -17,6 +17,12 @@ Public Class Addaddress
         AddHandler Label1.MouseDown, AddressOf pnltitlebar_MouseDown
     End Sub
 
+    Private Sub pnltitlebar_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ' The press is taken on the screen, so Panel1 and Label1 give the same offset as the form.
+        Dim mouse_downposition As Point = CType(sender, Control).PointToScreen(e.Location)
+        mouse_cursor = New Point(Left - mouse_downposition.X, Top - mouse_downposition.Y)
+    End Sub
+
     Private Sub pnltitlebar_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove, Panel1.MouseMove, Label1.MouseMove
         ' The form only follows the cursor while the left button is held.
         If e.Button = Windows.Forms.MouseButtons.Left Then

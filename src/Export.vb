@@ -10,6 +10,12 @@ Partial Public Class Export
         AddHandler PictureBox1.MouseDown, AddressOf pnltitlebar_MouseDown
     End Sub
 
+    Private Sub pnltitlebar_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ' The press is taken on the screen, so each title bar part gives its offset from the form.
+        Dim temp As Point = CType(sender, Control).PointToScreen(e.Location)
+        mouse_cursor = New Point(Left - temp.X, Top - temp.Y)
+    End Sub
+
     Private Sub pnltitlebar_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseMove, Label1.MouseMove, Panel1.MouseMove, MyBase.MouseMove
         If e.Button = MouseButtons.Left Then
             Dim temp As Point = MousePosition
@@ -93,12 +99,12 @@ Partial Public Class Export
             FileClose(1)
         End If
         If ListBox1.SelectedIndex = 1 Then
-            ' RichTextBox.SaveFile with only a path writes RTF, so this branch and the .doc branch
-            ' below both produce RTF content.
+            ' RichTextBox.SaveFile with only a path writes RTF for a .rtf name; the .doc branch below
+            ' asks for RTF by name, so both produce RTF content.
             rtb1.SaveFile(SaveFile.FileName)
         End If
         If ListBox1.SelectedIndex = 2 Then
-            rtb1.SaveFile(SaveFile.FileName)
+            rtb1.SaveFile(SaveFile.FileName, RichTextBoxStreamType.RichText)
         End If
         Opacity = 0.7
         Opacity = 0.6

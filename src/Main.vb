@@ -25,6 +25,15 @@ Public Class Main
     End Sub
 
     ''' <summary>
+    ''' Takes the press as a screen point, whichever of the three controls raised it, and stores its
+    ''' negative offset from the form's top-left corner.
+    ''' </summary>
+    Private Sub pnltitlebar_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        Dim pt As Point = CType(sender, Windows.Forms.Control).PointToScreen(e.Location)
+        Me.mouse_cursor = New Point(Me.Left - pt.X, Me.Top - pt.Y)
+    End Sub
+
+    ''' <summary>
     ''' Uses the screen position from Control.MousePosition rather than e.Location, so the result is
     ''' the same whichever of the three controls raised the event.
     ''' </summary>
