@@ -86,7 +86,8 @@ Partial Public Class Export
 
     ''' <summary>
     ''' The branch follows the list selection, not the filter picked in the dialog. With nothing
-    ''' selected no file is written, yet the form still fades and closes.
+    ''' selected no file is written, yet the form still fades and closes. FileOk runs while the
+    ''' dialog is modal and this form disabled, so the Close is posted to run once it returns.
     ''' </summary>
     Private Sub SaveFile_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFile.FileOk
         If ListBox1.SelectedIndex = 0 Then
@@ -113,7 +114,7 @@ Partial Public Class Export
         Opacity = 0.3
         Opacity = 0.2
         Opacity = 0.1
-        Close()
+        BeginInvoke(New MethodInvoker(AddressOf Close))
     End Sub
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -102,19 +102,25 @@ Public Class ContactTests
         Assert.False(IsOpen(Of MeltaRa.Export)())
 
         AddContact(main, "X", "Xi", "Xu")
+        AddContact(main, "X", "Yo", "Xa")
         main.ToolStripButton7.PerformClick()
-        main.FileListBox1.SelectedItem = "Xu,Xi"
         Dim target = Path.Combine(Addresses, "..", "Xu")
         Dim extensions = {".txt", ".rtf", ".doc"}
         For picked = -1 To 2
+            ' Each Export is of the other contact than the one before, ending on Xu,Xi.
+            main.FileListBox1.SelectedIndex = (picked + 1) Mod 2
             Raise(main.Label13, "OnClick")
             Dim export = Forms.Export
-            Assert.Equal("Xu,Xi", export.lblname.Text)
+            Assert.Equal(main.FileListBox1.SelectedItem, export.lblname.Text)
             Assert.Equal(main.rtb1.Text, export.rtb1.Text)
             export.ListBox1.SelectedIndex = picked
             export.SaveFile.FileName = target & picked & If(picked < 0, "", extensions(picked))
             If picked >= 0 Then Assert.EndsWith("*" & extensions(picked), export.SaveFile.Filter)
+            ' The dialog raises FileOk while it is modal, with the Export form disabled.
+            export.Enabled = False
             Raise(export.SaveFile, "OnFileOk", New System.ComponentModel.CancelEventArgs())
+            export.Enabled = True
+            PumpUntil(Function() Not IsOpen(Of MeltaRa.Export)())
             Assert.False(IsOpen(Of MeltaRa.Export)())
         Next
         Assert.False(File.Exists(target & "-1"))
