@@ -61,8 +61,9 @@ Partial Public Class Export
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        FontDialog.ShowDialog()
-        rtb1.Font = FontDialog.Font
+        If FontDialog.ShowDialog() = DialogResult.OK Then
+            rtb1.Font = FontDialog.Font
+        End If
     End Sub
 
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
@@ -86,10 +87,12 @@ Partial Public Class Export
 
     ''' <summary>
     ''' The branch follows the list selection, not the filter picked in the dialog. With nothing
-    ''' selected no file is written, yet the form still fades and closes. FileOk runs while the
-    ''' dialog is modal and this form disabled, so the Close is posted to run once it returns.
+    ''' selected no file is written and the form stays open for a format to be picked. FileOk runs
+    ''' while the dialog is modal and this form disabled, so the Close is posted to run once it
+    ''' returns.
     ''' </summary>
     Private Sub SaveFile_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFile.FileOk
+        If ListBox1.SelectedIndex = -1 Then Exit Sub
         If ListBox1.SelectedIndex = 0 Then
             Dim sw As New IO.StreamWriter(SaveFile.FileName)
             sw.Write(rtb1.Text)

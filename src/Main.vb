@@ -230,7 +230,8 @@ Public Class Main
         Reader.Close()
     End Sub
     Private Sub FileListBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles FileListBox1.SelectedIndexChanged
-        LoadFile()
+        ' When the list is refilled its selection goes, and with it the contact shown.
+        If FileListBox1.SelectedIndex = -1 Then rtb1.Text = "" Else LoadFile()
     End Sub
 
     ''' <summary>
@@ -396,6 +397,8 @@ Public Class Main
         My.Computer.FileSystem.DeleteFile(filelocation)
         My.Computer.FileSystem.DeleteDirectory(directorylocation, FileIO.DeleteDirectoryOption.DeleteAllContents)
         rtb1.Text = ""
+        ' Setting the same folder again lists it anew, without the removed contact.
+        FileListBox1.Path = FileListBox1.Path
     End Sub
 
     ''' <summary>

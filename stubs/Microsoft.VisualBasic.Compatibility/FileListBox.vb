@@ -22,7 +22,8 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
 
         ''' <summary>
         ''' Setting it, even to the same folder, lists again the names, without folder, of the
-        ''' files there that match Pattern.
+        ''' files there that match Pattern. A selection is dropped first, which raises
+        ''' SelectedIndexChanged.
         ''' </summary>
         Public Property Path() As String
             Get
@@ -32,6 +33,7 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
                 _path = value
                 Dim files As String() = System.IO.Directory.GetFiles(value, _pattern)
                 System.Array.Sort(files)
+                SelectedIndex = -1
                 Items.Clear()
                 For Each f As String In files
                     Items.Add(System.IO.Path.GetFileName(f))

@@ -15,11 +15,13 @@ Public Class BrowseTests
     End Sub
 
     <Fact>
-    Public Sub SelectingAContactShowsItsSummary()
+    Public Sub SelectingAContactShowsItsSummaryUntilTheLetterChanges()
         Dim main = Start()
         File.WriteAllText(Path.Combine(Addresses, "A", "A", "Ash,Amy"), "Amy Ash" & vbLf & "1 Elm Road")
         main.ToolStripButton30.PerformClick()
         main.FileListBox1.SelectedItem = "Ash,Amy"
         Assert.Equal("Amy Ash" & vbLf & "1 Elm Road", main.rtb1.Text)
+        main.ToolStripButton29.PerformClick()
+        Assert.Equal("", main.rtb1.Text)
     End Sub
 End Class

@@ -93,6 +93,7 @@ Public Class ContactTests
         Assert.False(File.Exists(summary))
         Assert.False(Directory.Exists(folder))
         Assert.Equal("", main.rtb1.Text)
+        Assert.Empty(main.FileListBox1.Items)
     End Sub
 
     <Fact>
@@ -121,7 +122,9 @@ Public Class ContactTests
             Raise(export.SaveFile, "OnFileOk", New System.ComponentModel.CancelEventArgs())
             export.Enabled = True
             PumpUntil(Function() Not IsOpen(Of MeltaRa.Export)())
-            Assert.False(IsOpen(Of MeltaRa.Export)())
+            ' With no format the form stays open, to be closed by hand.
+            Assert.Equal(picked < 0, IsOpen(Of MeltaRa.Export)())
+            If picked < 0 Then export.Button2.PerformClick()
         Next
         Assert.False(File.Exists(target & "-1"))
         Assert.Equal(main.rtb1.Text, File.ReadAllText(target & "0.txt"))
