@@ -101,10 +101,11 @@ Public Class Addaddress
     ''' Creates the contact folder
     ''' Documents\MeltaRa\Addresses\&lt;letter&gt;\&lt;surname&gt;,&lt;first name&gt;, along with
     ''' any missing parent folders. For letter B, surname X and first name Y that is
-    ''' ...\Addresses\B\X,Y. Create is enabled from the start, so if it is clicked before a letter
-    ''' is picked, the combo's prompt text becomes the category folder name.
+    ''' ...\Addresses\B\X,Y. Create is enabled from the start, but does nothing until one of the
+    ''' letters stands in the combo.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If Not ComboBox1.Items.Contains(ComboBox1.Text) Then Exit Sub
 
         ' If the folder already exists, this does not fail. A second contact with the same surname
         ' and first name shares the folder, and its files replace the earlier ones.

@@ -24,6 +24,8 @@ Public Class ContactTests
         Dim add = Forms.Addaddress
         Assert.Equal("Add New Contact", add.Label1.Text.Trim())
         Assert.All(Boxes(add), Sub(b) Assert.False(b.Enabled))
+        add.Button1.PerformClick()
+        Assert.True(IsOpen(Of MeltaRa.Addaddress)())
         add.ComboBox1.SelectedIndex = 2
         Assert.All(Boxes(add), Sub(b) Assert.True(b.Enabled))
 
