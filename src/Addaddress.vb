@@ -6,7 +6,7 @@ Public Class Addaddress
     ''' This is the offset from the cursor to the form's top-left corner. MouseMove adds it to the
     ''' screen cursor position, so it must be zero or negative for the form to keep its grab point.
     ''' </summary>
-    Dim mouse_cursor As Point
+    Dim mouse_offset As Point
 
     Public Sub New()
         InitializeComponent()
@@ -20,7 +20,7 @@ Public Class Addaddress
     Private Sub pnltitlebar_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         ' The press is taken on the screen, so Panel1 and Label1 give the same offset as the form.
         Dim mouse_downposition As Point = CType(sender, Control).PointToScreen(e.Location)
-        mouse_cursor = New Point(Left - mouse_downposition.X, Top - mouse_downposition.Y)
+        mouse_offset = New Point(Left - mouse_downposition.X, Top - mouse_downposition.Y)
     End Sub
 
     Private Sub pnltitlebar_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove, Panel1.MouseMove, Label1.MouseMove
@@ -29,7 +29,7 @@ Public Class Addaddress
             Dim mouse_changeposition As Point = Control.MousePosition
             ' For example, with the cursor at (500,300) and an offset of (-120,-10), the form
             ' moves to (380,290).
-            mouse_changeposition.Offset(mouse_cursor.X, mouse_cursor.Y)
+            mouse_changeposition.Offset(mouse_offset.X, mouse_offset.Y)
             Me.Location = mouse_changeposition
         End If
     End Sub

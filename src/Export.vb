@@ -1,5 +1,5 @@
 Partial Public Class Export
-    Dim mouse_cursor As Point
+    Dim mouse_offset As Point
 
     Public Sub New()
         InitializeComponent()
@@ -13,7 +13,7 @@ Partial Public Class Export
     Private Sub pnltitlebar_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         ' The press is taken on the screen, so each title bar part gives its offset from the form.
         Dim temp As Point = CType(sender, Control).PointToScreen(e.Location)
-        mouse_cursor = New Point(Left - temp.X, Top - temp.Y)
+        mouse_offset = New Point(Left - temp.X, Top - temp.Y)
     End Sub
 
     Private Sub pnltitlebar_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseMove, Label1.MouseMove, Panel1.MouseMove, MyBase.MouseMove
@@ -21,7 +21,7 @@ Partial Public Class Export
             Dim temp As Point = MousePosition
             ' Offset adds the stored value, e.g. pointer (500,300) with offset (-40,-10) places
             ' the form at (460,290).
-            temp.Offset(mouse_cursor.X, mouse_cursor.Y)
+            temp.Offset(mouse_offset.X, mouse_offset.Y)
             Me.Location = temp
         End If
     End Sub

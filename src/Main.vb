@@ -7,7 +7,7 @@ Public Class Main
     ''' stored as -30,-10 places the form at 470,290 when the cursor is at 500,300, keeping the same
     ''' spot under the pointer.
     ''' </summary>
-    Dim mouse_cursor As Point
+    Dim mouse_offset As Point
 
     ''' <summary>
     ''' With Just My Code enabled, the debugger steps over this constructor, including the
@@ -30,7 +30,7 @@ Public Class Main
     ''' </summary>
     Private Sub pnltitlebar_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         Dim pt As Point = CType(sender, Windows.Forms.Control).PointToScreen(e.Location)
-        Me.mouse_cursor = New Point(Me.Left - pt.X, Me.Top - pt.Y)
+        Me.mouse_offset = New Point(Me.Left - pt.X, Me.Top - pt.Y)
     End Sub
 
     ''' <summary>
@@ -40,7 +40,7 @@ Public Class Main
     Private Sub pnltitlebar_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove, Label1.MouseMove, PictureBox1.MouseMove
         If e.Button = Windows.Forms.MouseButtons.Left Then
             Dim pt As Point = Windows.Forms.Control.MousePosition
-            pt.Offset(Me.mouse_cursor.X, Me.mouse_cursor.Y)
+            pt.Offset(Me.mouse_offset.X, Me.mouse_offset.Y)
             Me.Location = pt
         End If
     End Sub
