@@ -236,10 +236,10 @@ Public Class Addaddress
 
         ' The summary file has no extension and sits in Addresses\<letter>\<letter>. This method
         ' does not create that folder, so it must already exist before writing.
-        Dim SIMtxtfile As New System.IO.StreamWriter(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\MeltaRa\Addresses\" & ComboBox1.Text & "\" & ComboBox1.Text & "\" & txtname3.Text & "," & txtname1.Text)
-        SIMtxtfile.Write(txtother.Text)
-        SIMtxtfile.Flush()
-        SIMtxtfile.Close()
+        Dim summarytxtfile As New System.IO.StreamWriter(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\MeltaRa\Addresses\" & ComboBox1.Text & "\" & ComboBox1.Text & "\" & txtname3.Text & "," & txtname1.Text)
+        summarytxtfile.Write(txtother.Text)
+        summarytxtfile.Flush()
+        summarytxtfile.Close()
         ' The file's final content is the rtb1 summary, because this Print overwrites the notes
         ' text written just above.
         FileOpen(1, My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\MeltaRa\Addresses\" & ComboBox1.Text & "\" & ComboBox1.Text & "\" & txtname3.Text & "," & txtname1.Text, OpenMode.Output)
