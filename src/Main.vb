@@ -110,8 +110,7 @@ Public Class Main
     ''' and back to 466. Any height other than the stored one counts as rolled up.
     ''' </summary>
     Private Sub RollUpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RollUpToolStripMenuItem.Click
-        Dim size2 As Double = lblheight.Text
-        If Me.Height = size2 Then
+        If Me.Height = lblheight.Text Then
             Me.Height = 25
             RollUpToolStripMenuItem.Text = "Rolldown"
         Else
